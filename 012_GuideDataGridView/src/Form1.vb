@@ -1,0 +1,8 @@
+Public Class Form1
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' ClearBeforeFill is True, so each Fill replaces the rows instead of appending to them.
+        Me.StudentTableAdapter.Fill(Me.StudentAdminDataSet.Student)
+
+    End Sub
+End Class
