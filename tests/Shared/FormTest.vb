@@ -28,6 +28,70 @@ Public Module FormTest
         Return n
     End Function
 
+    ''' <summary>
+    ''' Runs the action and answers, in turn, each modal window that it opens (a message box, a
+    ''' file or colour dialog, an input box). Returns the text that each window showed.
+    ''' </summary>
+    Public Function Answering(action As Action, ParamArray answers() As Action(Of Form)) As List(Of String)
+        Dim shown As New List(Of String)
+        Dim before = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim handled As New List(Of Form)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                    If f.Modal AndAlso f.Visible AndAlso Not before.Contains(f) AndAlso Not handled.Contains(f) Then
+                        handled.Add(f)
+                        shown.Add(TextOf(f))
+                        If handled.Count <= answers.Length Then answers(handled.Count - 1)(f) Else f.Close()
+                        Exit For
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+        Return shown
+    End Function
+
+    ''' <summary>The answer that presses a message box's button.</summary>
+    Public Function Press(result As DialogResult) As Action(Of Form)
+        Return Sub(f) f.DialogResult = result
+    End Function
+
+    ''' <summary>The answer that types a name into a file dialog and accepts it.</summary>
+    Public Function FileName(path As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim box = Descendants(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                   box.Text = path
+                   Descendants(f).OfType(Of Button)().First(Function(b) b.Text.Contains("Open") OrElse b.Text.Contains("Save")).PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>The answer that types a text into an input box and accepts it.</summary>
+    Public Function Typing(text As String) As Action(Of Form)
+        Return Sub(f)
+                   Descendants(f).OfType(Of TextBox)().First().Text = text
+                   f.AcceptButton.PerformClick()
+               End Sub
+    End Function
+
+    Public Function Descendants(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
+    End Function
+
+    ''' <summary>A window's caption, its message (a message box paints it) and its labels.</summary>
+    Public Function TextOf(f As Form) As String
+        Dim message = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim parts As New List(Of String) From {f.Text}
+        If message IsNot Nothing Then parts.Add(CStr(message.GetValue(f)))
+        parts.AddRange(Descendants(f).OfType(Of Label)().Select(Function(l) l.Text))
+        Return String.Join(" ", parts)
+    End Function
+
     Public Function Same(a As Color, b As Color) As Boolean
         Return a.ToArgb() = b.ToArgb()
     End Function
