@@ -93,6 +93,18 @@ Public Class Form1
         End If
     End Sub
 
+    Private Sub Form1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        isDrawing = True
+        startPoint = New Point(e.X, e.Y)
+        oldPoint = New Point(e.X, e.Y)
+        If drawTool = drawTools.String Then
+            '文字在按下的位置输入，屏幕和位图各画一次
+            Dim str As String = InputBox("请输入文字")
+            Me.CreateGraphics.DrawString(str, Me.Font, New SolidBrush(foreColor), e.X, e.Y)
+            ig.DrawString(str, Me.Font, New SolidBrush(foreColor), e.X, e.Y)
+        End If
+    End Sub
+
     Private Sub Form1_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         isDrawing = False
 

@@ -79,6 +79,30 @@ Public Module FormTest
                End Sub
     End Function
 
+    ''' <summary>The answer that picks a base colour in a colour dialog and accepts it.</summary>
+    Public Function Choosing(color As Color) As Action(Of Form)
+        Return Sub(f)
+                   Dim swatch = Descendants(f).First(Function(c) c.GetType().Name = "SmallColorControl" AndAlso
+                                                         Same(CType(FieldOf(c, "internalcolor"), Color), color))
+                   Raise(swatch, "OnClick", EventArgs.Empty)
+                   Descendants(f).OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Raises a control's event as its protected On… method does.</summary>
+    Public Sub Raise(c As Control, method As String, e As EventArgs)
+        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
+    End Sub
+
+    Public Function FieldOf(o As Object, name As String) As Object
+        Dim t = o.GetType()
+        Do
+            Dim field = t.GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
+            If field IsNot Nothing Then Return field.GetValue(o)
+            t = t.BaseType
+        Loop
+    End Function
+
     Public Function Descendants(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
     End Function
