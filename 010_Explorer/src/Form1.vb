@@ -15,9 +15,9 @@ Public Class Form1
             ' gives "C:\Data", the folder whose contents are listed.
             DestnationDir = Directory.GetParent(FileList.Items(0).Text).FullName
         End If
-        ' Keeps only the text after the last backslash, so "C:\Data\a.txt" gives "a.txt"; with no
-        ' backslash, i is -1 and the whole string is kept.
-        Dim i As Integer = SourceFileName.LastIndexOf("\")
+        ' Keeps only the text after the last directory separator, so "C:\Data\a.txt" gives "a.txt";
+        ' with no separator, i is -1 and the whole string is kept.
+        Dim i As Integer = SourceFileName.LastIndexOf(Path.DirectorySeparatorChar)
         Dim FileName As String = SourceFileName.Substring(i + 1)
         Try
             MessageBox.Show("Copy to " & DestnationDir)
@@ -47,7 +47,7 @@ Public Class Form1
         DirTree.ExpandAll()
     End Sub
 
-    Private Sub FileList_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FileList_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileList.DoubleClick
         For Each SelectedIndex As Integer In FileList.SelectedIndices
             FileListShow(FileList.Items(SelectedIndex).Text)
         Next
