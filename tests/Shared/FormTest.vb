@@ -43,7 +43,10 @@ Public Module FormTest
                     If f.Modal AndAlso f.Visible AndAlso Not before.Contains(f) AndAlso Not handled.Contains(f) Then
                         handled.Add(f)
                         shown.Add(TextOf(f))
-                        If handled.Count <= answers.Length Then answers(handled.Count - 1)(f) Else f.Close()
+                        ' Answered from the message loop, not inside this tick, so that a window the
+                        ' answer opens in turn is answered by a later tick.
+                        Dim answer = If(handled.Count <= answers.Length, answers(handled.Count - 1), Sub(w As Form) w.Close())
+                        f.BeginInvoke(answer, f)
                         Exit For
                     End If
                 Next

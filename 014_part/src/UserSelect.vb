@@ -1,0 +1,9 @@
+''' <summary>
+''' 读者查看图书信息表中的图书（只读）。
+''' </summary>
+Public Class UserSelect
+
+    Private Sub UserSelect_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.OleDbDataAdapter1.Fill(Me.Ds, "图书信息表")
+    End Sub
+End Class
