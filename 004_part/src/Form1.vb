@@ -5,7 +5,7 @@ Public Class Form1
 
     Private pre As New System.Collections.Specialized.StringCollection
     Private iNext As New System.Collections.Specialized.StringCollection
-    Private Declare Function ExtractIcon Lib "shell32.dll" Alias "ExtractIconA" (ByVal hInst As Int32, ByVal lpszExeFileName As String, ByVal nIconIndex As Int32) As Int32
+    Private Declare Function ExtractIcon Lib "shell32.dll" Alias "ExtractIconA" (ByVal hInst As Int32, ByVal lpszExeFileName As String, ByVal nIconIndex As Int32) As IntPtr
     Private Declare Function GetDriveType Lib "kernel32" Alias "GetDriveTypeA" (ByVal nDrive As String) As Int32
     Private Declare Function SHGetFileInfo Lib "shell32.dll" (ByVal pszPath As String, ByVal dwFileAttributes As Int32, ByRef psfi As SHFILEINFO, ByVal cbFileInfo As Int32, ByVal uFlags As Int32) As IntPtr
     Private Const SHGFI_ICON = &H100
@@ -36,12 +36,12 @@ Public Class Form1
 
 
     Private Function myExtractIcon(ByVal FileName As String, ByVal iIndex As Integer) As Icon
-        Dim i As Int32
+        Dim i As IntPtr
         Dim ico As Icon
         Try
             i = ExtractIcon(Me.Handle.ToInt32(), FileName, iIndex)
             ' A zero handle means no icon was found, and the function then returns Nothing.
-            If i Then
+            If i <> IntPtr.Zero Then
                 ico = Icon.FromHandle(i)
                 Return ico
             End If
@@ -491,9 +491,9 @@ Public Class Form1
     End Sub
     Private Sub CopyFiles(ByVal varFromDirectory As String, ByVal varToDirectory As String)
         Dim Folders(), files() As String
-        ' LastIndexOf keeps the leading backslash of the last segment, so copying "C:\a\b" into
+        ' LastIndexOf keeps the leading separator of the last segment, so copying "C:\a\b" into
         ' "D:\x" creates "D:\x\b".
-        Directory.CreateDirectory(varToDirectory & varFromDirectory.Substring(varFromDirectory.LastIndexOf("\")))
+        Directory.CreateDirectory(varToDirectory & varFromDirectory.Substring(varFromDirectory.LastIndexOf(Path.DirectorySeparatorChar)))
 
         If Directory.Exists(varFromDirectory) = False Then Exit Sub
 
@@ -503,7 +503,7 @@ Public Class Form1
             '递归
             For Each folder As String In Folders
                 ' Each subfolder is copied into the new folder, so "C:\a\b\c" lands in "D:\x\b\c".
-                CopyFiles(folder, varToDirectory & varFromDirectory.Substring(varFromDirectory.LastIndexOf("\")))
+                CopyFiles(folder, varToDirectory & varFromDirectory.Substring(varFromDirectory.LastIndexOf(Path.DirectorySeparatorChar)))
             Next
         End If
 
@@ -513,7 +513,7 @@ Public Class Form1
             '复制文件
             For Each filePath As String In files
                 ' "C:\a\b\f.txt" becomes "D:\x\b\f.txt". Existing files are overwritten.
-                File.Copy(filePath, varToDirectory & varFromDirectory.Substring(varFromDirectory.LastIndexOf("\")) & filePath.Substring(filePath.LastIndexOf("\")), True)
+                File.Copy(filePath, varToDirectory & varFromDirectory.Substring(varFromDirectory.LastIndexOf(Path.DirectorySeparatorChar)) & filePath.Substring(filePath.LastIndexOf(Path.DirectorySeparatorChar)), True)
             Next
         End If
     End Sub
