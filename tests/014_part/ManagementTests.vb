@@ -34,7 +34,7 @@ Public Class ManagementTests
     End Function
 
     ''' <summary>Types into a box as a user does: into it, then out of it, which hands the text to its binding.</summary>
-    Private Shared Sub Typing(box As TextBox, text As String)
+    Private Shared Sub TypeInto(box As TextBox, text As String)
         box.Focus()
         box.Text = text
         box.FindForm().SelectNextControl(box, True, True, True, True)
@@ -94,7 +94,7 @@ Public Class ManagementTests
     Public Sub AnEditedStudentReachesTheDatabase()
         Using f As New studentgl()
             f.Show()
-            Typing(f.Txt2, "张小三")
+            TypeInto(f.Txt2, "张小三")
             Assert.Contains("该学生信息更新成功!", Answering(Sub() f.Button2.PerformClick(), Press(DialogResult.OK)).Single())
         End Using
         Using again As New studentgl()
@@ -142,7 +142,7 @@ Public Class ManagementTests
     Public Sub ACategoryIsChangedAfterYesAndTheCurrentOneDeleted()
         Using f As New booklbgl()
             f.Show()
-            Typing(f.bookname, "长篇小说")
+            TypeInto(f.bookname, "长篇小说")
             Answering(Sub() f.Button1.PerformClick(), Press(DialogResult.No))
             Assert.Equal({"小说", "历史"}, Stored(Of booklbgl)(Function(w) w.Ds.图书类别表, "名称"))
             Dim shown = Answering(Sub() f.Button1.PerformClick(), Press(DialogResult.Yes), Press(DialogResult.OK))
