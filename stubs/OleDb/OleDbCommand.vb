@@ -47,7 +47,7 @@ Namespace Global.System.Data.OleDb
             Dim sql = Regex.Replace(CommandText, "DELETE\s+\*\s+FROM", "DELETE FROM", RegexOptions.IgnoreCase)
             Dim command As New SqliteCommand(sql, Connection.Sqlite)
             Dim marks = Regex.Matches(sql, "'[^']*'|\?").Cast(Of Match)().Where(Function(m) m.Value = "?").ToList()
-            Dim dateColumns = Nothing
+            Dim dateColumns As List(Of String) = Nothing
             For i = 0 To Math.Min(marks.Count, list.Count) - 1
                 Dim p = CType(list(i), OleDbParameter)
                 Dim value = p.Value
