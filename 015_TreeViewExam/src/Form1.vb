@@ -40,7 +40,7 @@ Public Class Form1
     Private Sub 删除节点ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 删除节点ToolStripMenuItem.Click
         If (Me.TreeView1.SelectedNode IsNot Nothing) Then
             ' Removing a node also removes all of its children.
-            TreeView1.Nodes.Remove(TreeView1.SelectedNode)
+            TreeView1.SelectedNode.Remove()
         End If
     End Sub
 End Class

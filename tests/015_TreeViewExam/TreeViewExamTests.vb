@@ -32,6 +32,17 @@ Public Class TreeViewExamTests
             f.展开所有节点ToolStripMenuItem.PerformClick()
             Assert.True(root.IsExpanded)
 
+            tree.SelectedNode = child
+            f.增加子节点ToolStripMenuItem.PerformClick()
+            Dim grandchild = child.Nodes(0)
+            f.删除节点ToolStripMenuItem.PerformClick()
+            Assert.Equal({"同级节点"}, root.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
+            Assert.Null(grandchild.TreeView)
+            tree.SelectedNode = root.Nodes(0)
+            f.删除节点ToolStripMenuItem.PerformClick()
+            Assert.Empty(root.Nodes)
+            Assert.Equal(2, tree.Nodes.Count)
+
             tree.SelectedNode = root
             f.删除节点ToolStripMenuItem.PerformClick()
             Assert.Equal(1, tree.Nodes.Count)
