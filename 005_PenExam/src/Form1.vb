@@ -1,7 +1,7 @@
 Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Paint reads SelectedItem from all three lists, which would be Nothing with no selection,
+        ' Paint reads the text of all three lists, which would be empty with no selection,
         ' so each list needs an index before the first paint.
         ComboBox1.SelectedIndex = 0
         ComboBox2.SelectedIndex = 0
@@ -18,7 +18,7 @@ Public Class Form1
 
         ' The list item "OutSet" has no branch of its own and reaches the Else, which is what
         ' selects Outset.
-        choice = ComboBox1.SelectedItem.ToString()
+        choice = ComboBox1.Text
         '根据下拉列表中的显示的文本，来选择pen对象的对齐方式
         If (choice = "Insert") Then
             pen.Alignment = Drawing2D.PenAlignment.Inset
@@ -35,7 +35,7 @@ Public Class Form1
         '根据下拉列表中显示的文本，来选择pen对象的虚线样式
         Dim choice1 As String
 
-        choice1 = ComboBox2.SelectedItem.ToString()
+        choice1 = ComboBox2.Text
 
         ' Text that matches no branch leaves the pen's default dash style.
         If (choice1 = "Dash") Then
@@ -53,7 +53,7 @@ Public Class Form1
         '根据下拉列表中显示的文本，来选择pen对象的线帽类型
         Dim choice2 As String
 
-        choice2 = ComboBox3.SelectedItem.ToString()
+        choice2 = ComboBox3.Text
 
         If (choice2 = "ArrowAnchor") Then
             pen.EndCap = Drawing2D.LineCap.ArrowAnchor

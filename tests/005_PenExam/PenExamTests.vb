@@ -26,4 +26,19 @@ Public Class PenExamTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AListLeftWithItsTextButNoSelectionStillChoosesThePen()
+        Using f As New Form1()
+            f.Show()
+            ' Enter in the list's text box leaves the item's text but no selected index under Mono.
+            f.ComboBox2.SelectedItem = "Solid"
+            Raise(DirectCast(FieldOf(f.ComboBox2, "textbox_ctrl"), Control), "OnKeyPress", New KeyPressEventArgs(ChrW(Keys.Enter)))
+            Assert.Equal("Solid", f.ComboBox2.Text)
+            Assert.Equal(-1, f.ComboBox2.SelectedIndex)
+            Dim solid = PaintOf(f, 400, 400)
+            Assert.True(Count(solid, New Rectangle(50, 340, 230, 1), AddressOf Black) > 200)
+            f.Close()
+        End Using
+    End Sub
+
 End Class
