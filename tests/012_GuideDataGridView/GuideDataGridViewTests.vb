@@ -24,6 +24,9 @@ Public Class GuideDataGridViewTests
             Assert.Equal({"学号", "姓名", "籍贯"}, f.DataGridView1.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText))
             Dim rows = {"2024001 张三 北京", "2024002 李四 上海", "2024003 王五 广州"}
             Assert.Equal(rows, Listed(f))
+            ' One grid row per student, in the database's order, and the new row last.
+            Assert.Equal({"2024001", "2024002", "2024003", ""},
+                         f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) If(r.IsNewRow, "", CStr(r.Cells(0).Value))))
             ' A row that the database lacks goes: Fill replaces the rows rather than adding to them.
             f.StudentAdminDataSet.Student.Rows.Add("2024999", "赵六", "天津")
             f.StudentTableAdapter.Fill(f.StudentAdminDataSet.Student)
