@@ -15,7 +15,9 @@ Partial Public Class bookjieyue
 
     Private Sub bookjieyue_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Fill opens and closes the connection itself when it is closed.
+        Me.DataGrid1.DataSource = Nothing
         Me.OleDbDataAdapter1.Fill(Me.Ds, "借阅信息表")
+        Me.DataGrid1.SetDataBinding(Me.Ds, "借阅信息表")
 
     End Sub
 
@@ -63,7 +65,9 @@ Partial Public Class bookjieyue
                 ' Fill adds rows to what the table already holds, so it is emptied first to avoid
                 ' showing rows twice.
                 Me.Ds.借阅信息表.Clear()
+                Me.DataGrid1.DataSource = Nothing
                 Me.OleDbDataAdapter1.Fill(Me.Ds, "借阅信息表")
+                Me.DataGrid1.SetDataBinding(Me.Ds, "借阅信息表")
                 Me.BindingContext(Me.Ds, "借阅信息表").Position = Me.BindingContext(Me.Ds, "借阅信息表").Count - 1
                 OleDbConnection1.Close()
                 MessageBox.Show("增加信息成功！", "恭喜", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -92,7 +96,9 @@ Partial Public Class bookjieyue
         OleDbDataAdapter1.DeleteCommand.Parameters.AddWithValue("借阅编号", Me.TextBox1.Text)
         OleDbDataAdapter1.DeleteCommand.ExecuteNonQuery()
         Me.Ds.借阅信息表.Clear()
+        Me.DataGrid1.DataSource = Nothing
         Me.OleDbDataAdapter1.Fill(Me.Ds, "借阅信息表")
+        Me.DataGrid1.SetDataBinding(Me.Ds, "借阅信息表")
         OleDbConnection1.Close()
         MessageBox.Show("该学生的信息已被删除!", "恭喜", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub

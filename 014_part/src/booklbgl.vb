@@ -19,7 +19,9 @@ Public Class booklbgl
 
     Private Sub mainform3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '这条语句将数据装入表“Ds.图书类别表”中。您可以根据需要移动或删除它。
+        Me.DataGrid1.DataSource = Nothing
         Me.OleDbDataAdapter1.Fill(Ds, "图书类别表")
+        Me.DataGrid1.SetDataBinding(Ds, "图书类别表")
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -36,7 +38,9 @@ Public Class booklbgl
                 OleDbDataAdapter1.InsertCommand.ExecuteNonQuery()
                 ' Clear first so the refill replaces the grid's rows rather than adding to them.
                 Ds.图书类别表.Clear()
+                DataGrid1.DataSource = Nothing
                 OleDbDataAdapter1.Fill(Ds, "图书类别表")
+                DataGrid1.SetDataBinding(Ds, "图书类别表")
                 ' The select has no ORDER BY, so the last position is whatever row the database
                 ' returns last; the new category is only expected to be there.
                 BindingContext(Ds, "图书类别表").Position = BindingContext(Ds, "图书类别表").Count - 1

@@ -2,7 +2,9 @@ Public Class studentgl
 
     Private Sub mainform1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Fill opens and closes the connection itself when it is closed.
+        Me.DataGrid1.DataSource = Nothing
         Me.OleDbDataAdapter1.Fill(Me.Ds, "学生信息表")
+        Me.DataGrid1.SetDataBinding(Me.Ds, "学生信息表")
     End Sub
 
 
@@ -32,7 +34,9 @@ Public Class studentgl
             OleDbDataAdapter1.InsertCommand.ExecuteNonQuery()
             ' Clear before refilling so the grid holds only the table's current rows.
             Ds.学生信息表.Clear()
+            DataGrid1.DataSource = Nothing
             OleDbDataAdapter1.Fill(Ds, "学生信息表")
+            DataGrid1.SetDataBinding(Ds, "学生信息表")
             Me.BindingContext(Ds, "学生信息表").Position = Me.BindingContext(Ds, "学生信息表").Count - 1
             Me.DataGrid1.Select(Me.DataGrid1.CurrentRowIndex)
             OleDbConnection1.Close()
@@ -74,7 +78,9 @@ Public Class studentgl
         OleDbDataAdapter1.DeleteCommand.Parameters(0).Value = txt1.Text
         OleDbDataAdapter1.DeleteCommand.ExecuteNonQuery()
         Ds.学生信息表.Clear()
+        DataGrid1.DataSource = Nothing
         OleDbDataAdapter1.Fill(Ds, "学生信息表")
+        DataGrid1.SetDataBinding(Ds, "学生信息表")
         OleDbConnection1.Close()
         MessageBox.Show("该学生的信息已被删除!", "恭喜", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub

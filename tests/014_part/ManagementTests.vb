@@ -53,12 +53,17 @@ Public Class ManagementTests
             Assert.Same(f.Ds, f.DataGrid1.DataSource)
             Assert.Equal(2, f.Ds.学生信息表.Count)
             Assert.Equal("2024001", f.txt1.Text)
+            ' Picking a row in the grid shows it in the boxes.
+            f.DataGrid1.CurrentRowIndex = 1
+            Assert.Equal("2024002", f.txt1.Text)
             Fill({f.txt1, f.Txt2, f.Txt3, f.Txt4, f.Txt5}, {"2024003", "王五", "男", "计算机三班", "2024-09-03"})
             Dim shown = Answering(Sub() f.Button1.PerformClick(), Press(DialogResult.OK))
             Assert.Contains("恭喜你，保存成功！", shown.Single())
             Assert.Equal(#9/3/2024#, f.Ds.学生信息表.FindBy学号("2024003").登记日期)
             Assert.Equal(2, f.BindingContext(f.Ds, "学生信息表").Position)
             Assert.Equal("2024003", f.txt1.Text)
+            f.DataGrid1.CurrentRowIndex = 0
+            Assert.Equal("2024001", f.txt1.Text)
         End Using
         Assert.Equal({"2024001", "2024002", "2024003"}, Students())
     End Sub
@@ -110,6 +115,8 @@ Public Class ManagementTests
             f.Show()
             Assert.Same(f.Ds, f.DataGrid1.DataSource)
             Assert.Equal(2, f.Ds.图书类别表.Count)
+            f.DataGrid1.CurrentRowIndex = 1
+            Assert.Equal("历史", f.bookname.Text)
             f.booknumber.Text = "C03"
             f.bookname.Text = "诗歌"
             Assert.Empty(Answering(Sub() f.Button4.PerformClick()))
@@ -156,6 +163,19 @@ Public Class ManagementTests
         End Using
         Assert.Equal({"C01", "C03"}, Categories())
         Assert.Equal({"长篇小说", "诗歌"}, Stored(Of booklbgl)(Function(w) w.Ds.图书类别表, "名称"))
+    End Sub
+
+    <Fact>
+    Public Sub TheCategoryWindowOpensOnASingleCategory()
+        Using f As New booklbgl()
+            f.Show()
+            f.Button2.PerformClick()
+        End Using
+        Using f As New booklbgl()
+            f.Show()
+            Assert.Equal("C02", f.booknumber.Text)
+            Assert.Equal(1, f.DataGrid1.BindingContext(f.Ds, "图书类别表").Count)
+        End Using
     End Sub
 
     <Fact>
