@@ -5,9 +5,9 @@ Public Class Form1
 
     Private pre As New System.Collections.Specialized.StringCollection
     Private iNext As New System.Collections.Specialized.StringCollection
-    Private Declare Function ExtractIcon Lib "shell32.dll" Alias "ExtractIconA" (ByVal hInst As Int32, ByVal lpszExeFileName As String, ByVal nIconIndex As Int32) As IntPtr
-    Private Declare Function GetDriveType Lib "kernel32" Alias "GetDriveTypeA" (ByVal nDrive As String) As Int32
-    Private Declare Function SHGetFileInfo Lib "shell32.dll" (ByVal pszPath As String, ByVal dwFileAttributes As Int32, ByRef psfi As SHFILEINFO, ByVal cbFileInfo As Int32, ByVal uFlags As Int32) As IntPtr
+    Private Declare Function ExtractIcon Lib "shell32.dll" Alias "ExtractIconA" (ByVal hInst As Int32, <MarshalAs(UnmanagedType.LPStr)> ByVal lpszExeFileName As String, ByVal nIconIndex As Int32) As IntPtr
+    Private Declare Function GetDriveType Lib "kernel32" Alias "GetDriveTypeA" (<MarshalAs(UnmanagedType.LPStr)> ByVal nDrive As String) As Int32
+    Private Declare Function SHGetFileInfo Lib "shell32.dll" (<MarshalAs(UnmanagedType.LPStr)> ByVal pszPath As String, ByVal dwFileAttributes As Int32, ByRef psfi As SHFILEINFO, ByVal cbFileInfo As Int32, ByVal uFlags As Int32) As IntPtr
     Private Const SHGFI_ICON = &H100
     Private Const SHGFI_SMALLICON = &H1
     Private Const SHGFI_LARGEICON = &H0
@@ -306,6 +306,8 @@ Public Class Form1
     Private Sub ListView1_ItemActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.ItemActivate
         ''向下
         Dim path As String
+        ' Mono raises ItemActivate for a double-click anywhere in the list; Windows only on an item.
+        If Me.ListView1.FocusedItem Is Nothing Then Return
 
         ' strFilePath is set only at the end of InitList2, so it names the folder whose full
         ' listing last completed. The item text is joined to it to form the path.
@@ -329,15 +331,15 @@ Public Class Form1
     End Sub
 
     Private Sub TreeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
-        ' treenode is the node last hit by a mouse press, not necessarily the selected one.
-        ' Presses that hit no node, or hit TopNode, are ignored.
+        ' Mono raises this before MouseDown, so treenode is taken from the event. TopNode is ignored.
+        treenode = e.Node
         If treenode Is Nothing OrElse treenode.Equals(TreeView1.TopNode) Then
         Else
             ' FullPath begins with the root text 我的电脑 and a separator, which is five characters. A
-            ' drive node's text already ends in a backslash, so "我的电脑\C:\\Windows" becomes
-            ' "C:\\Windows" and then "C:\Windows".
+            ' drive node's text already ends in a separator, so "我的电脑\C:\\Windows" becomes
+            ' "C:\\Windows" and then "C:\Windows", and "/\usr" becomes "/usr".
             Me.TextBox1.Text = Me.TreeView1.SelectedNode.FullPath.Substring(5)
-            TextBox1.Text = Replace(TextBox1.Text, "\\", "\")
+            TextBox1.Text = Replace(Replace(TextBox1.Text, "\\", "\"), "/\", "/")
             Try
                 Me.InitList2(TextBox1.Text)
             Catch ex As Exception
@@ -350,14 +352,15 @@ Public Class Form1
 
     Private Sub TreeView1_BeforeExpand(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles TreeView1.BeforeExpand
         Try
+            treenode = e.Node
             If treenode Is Nothing OrElse treenode.Equals(TreeView1.TopNode) Then
 
             Else
                 ' Same path rule as AfterSelect: drop the five-character root prefix, then
-                ' collapse the doubled backslash that follows the drive text.
+                ' collapse the doubled separator that follows the drive text.
                 Me.TextBox1.Text = treenode.FullPath.Substring(5)
-                TextBox1.Text = Replace(TextBox1.Text, "\\", "\")
-                add_node(treenode.FullPath.Substring(5), treenode)
+                TextBox1.Text = Replace(Replace(TextBox1.Text, "\\", "\"), "/\", "/")
+                add_node(TextBox1.Text, treenode)
             End If
         Catch ex As Exception
             MsgBox("设备没准备好！")
@@ -397,7 +400,7 @@ Public Class Form1
     End Sub
 
     Private Sub TreeView1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TreeView1.MouseDown
-        ' GetNodeAt returns Nothing over empty space, which the handlers treat as nothing to do.
+        ' GetNodeAt returns Nothing over empty space. AfterSelect and BeforeExpand set their own node.
         Me.treenode = TreeView1.GetNodeAt(e.X, e.Y)
     End Sub
     Private Sub ListViewAB(ByVal n As Integer)

@@ -84,6 +84,47 @@ Public Class ExplorerTests
         Assert.Contains("tmp", Names())
     End Sub
 
+    ''' <summary>The node under the parent with the given text, its parent expanded first as a click on its + does.</summary>
+    Private Shared Function Child(parent As TreeNode, text As String) As TreeNode
+        parent.Expand()
+        Return parent.Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = text)
+    End Function
+
+    <Fact>
+    Public Sub TheTreeExpandsAndListsFoldersBelowTheDrive()
+        Dim parts = dir.Split({"/"c}, StringSplitOptions.RemoveEmptyEntries)
+        Dim node = f.TreeView1.Nodes(0).Nodes(0)
+        For Each part In parts
+            node = Child(node, part)
+        Next
+        f.TreeView1.SelectedNode = node
+        ' The tree joins folders with its PathSeparator, a backslash, which MONO_IOMAP reads as "/".
+        Assert.Equal(dir, f.TextBox1.Text.Replace("\"c, "/"c))
+        Assert.Equal({"a.txt", "folder", "target"}, Names())
+        node.Expand()
+        Assert.Equal({"folder", "target"}, node.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).OrderBy(Function(n) n))
+        ' Collapsing the root leaves the program running.
+        f.TreeView1.Nodes(0).Collapse()
+        Assert.Equal({"a.txt", "folder", "target"}, Names())
+    End Sub
+
+    <Fact>
+    Public Sub AFolderWithAChineseFileNameIsListedWithoutAMessage()
+        File.WriteAllText(Path.Combine(dir, "folder", "中文文件.txt"), "")
+        OpenTestFolder()
+        Assert.Empty(Answering(Sub() Activate("folder")))
+        Assert.Equal({"inner", "中文文件.txt"}, Names())
+    End Sub
+
+    <Fact>
+    Public Sub ActivatingTheListWithNoItemKeepsTheListing()
+        OpenTestFolder()
+        Assert.Null(f.ListView1.FocusedItem)
+        Raise(f.ListView1, "OnItemActivate", EventArgs.Empty)
+        Assert.Equal(dir, f.TextBox1.Text)
+        Assert.Equal({"a.txt", "folder", "target"}, Names())
+    End Sub
+
     <Fact>
     Public Sub CopyAndPasteCopiesFilesAndWholeFoldersIntoTheAddressBoxFolder()
         OpenTestFolder()
