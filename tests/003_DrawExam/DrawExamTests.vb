@@ -118,6 +118,9 @@ Public Class DrawExamTests
         f.ToolStripButton1.PerformClick()
         Drag(10, 30, 100, 30)
         Dim file = Path.Combine(Path.GetTempPath(), "draw" & Guid.NewGuid().ToString("N") & ".bmp")
+        ' Mono's dialog opens in the folder it last used (~/.mono/mwf_config); when that folder is
+        ' gone it opens on its virtual Desktop, where Save does nothing.
+        f.saveFileDg.InitialDirectory = Path.GetTempPath()
         Answering(Sub() f.保存ToolStripMenuItem.PerformClick(), FileName(file))
         Try
             Assert.Equal("MyDraw" & vbTab & file, f.Text)
