@@ -31,6 +31,8 @@ Public Class Form1
                 Me.OleDbConnection1.Close()
             Catch ex As Exception
                 Me.OleDbConnection1.Close()
+                MsgBox(ex.Message, , "登录失败")
+                Exit Sub
             End Try
             If nCount = 1 Then
                 userpass = CType(Ds.Tables("管理员表").Rows(0).Item("密码"), String)
@@ -44,12 +46,14 @@ Public Class Form1
             If userpass = Text2.Text Then
                 If strRight = "admin" Then
                     Dim frmMain As New mainform
+                    AddHandler frmMain.FormClosed, Sub() Me.Close()
                     frmMain.Show()
                 Else
                     Dim frmUser As New UserSelect
+                    AddHandler frmUser.FormClosed, Sub() Me.Close()
                     frmUser.Show()
                 End If
-                Me.Finalize()
+                Me.Hide()
             Else
                 MsgBox("密码错误!", , "登录失败")
                 Text2.Text = ""

@@ -86,21 +86,30 @@ Partial Public Class bookjieyue
         Dim Miduanhao As String
         Dim result = MessageBox.Show("确认要删除该学生的信息吗", "提醒", MessageBoxButtons.OKCancel, MessageBoxIcon.Warning)
         If result = Windows.Forms.DialogResult.Cancel Then Exit Sub
-        OleDbConnection1.Open()
-        Miduanhao = "delete * from 借阅信息表 where 借阅编号=?"
-        OleDbDataAdapter1.DeleteCommand.Connection = OleDbConnection1
-        OleDbDataAdapter1.DeleteCommand.CommandText = Miduanhao
-        OleDbDataAdapter1.DeleteCommand.Parameters.Clear()
-        ' Deletes whatever loan number the box shows, even if edited. If no row matches, nothing
-        ' is removed and success is still reported.
-        OleDbDataAdapter1.DeleteCommand.Parameters.AddWithValue("借阅编号", Me.TextBox1.Text)
-        OleDbDataAdapter1.DeleteCommand.ExecuteNonQuery()
-        Me.Ds.借阅信息表.Clear()
-        Me.DataGrid1.DataSource = Nothing
-        Me.OleDbDataAdapter1.Fill(Me.Ds, "借阅信息表")
-        Me.DataGrid1.SetDataBinding(Me.Ds, "借阅信息表")
-        OleDbConnection1.Close()
-        MessageBox.Show("该学生的信息已被删除!", "恭喜", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Try
+            OleDbConnection1.Open()
+            Miduanhao = "delete * from 借阅信息表 where 借阅编号=?"
+            OleDbDataAdapter1.DeleteCommand.Connection = OleDbConnection1
+            OleDbDataAdapter1.DeleteCommand.CommandText = Miduanhao
+            OleDbDataAdapter1.DeleteCommand.Parameters.Clear()
+            ' Deletes whatever loan number the box shows, even if edited; a number that matches no
+            ' row is reported.
+            OleDbDataAdapter1.DeleteCommand.Parameters.AddWithValue("借阅编号", Me.TextBox1.Text)
+            If OleDbDataAdapter1.DeleteCommand.ExecuteNonQuery() = 0 Then
+                OleDbConnection1.Close()
+                MsgBox("没有借阅编号为" & Me.TextBox1.Text & "的记录！")
+                Exit Sub
+            End If
+            Me.Ds.借阅信息表.Clear()
+            Me.DataGrid1.DataSource = Nothing
+            Me.OleDbDataAdapter1.Fill(Me.Ds, "借阅信息表")
+            Me.DataGrid1.SetDataBinding(Me.Ds, "借阅信息表")
+            OleDbConnection1.Close()
+            MessageBox.Show("该学生的信息已被删除!", "恭喜", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Catch ex As Exception
+            OleDbConnection1.Close()
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

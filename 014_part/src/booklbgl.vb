@@ -84,10 +84,18 @@ Public Class booklbgl
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' Position indexes Rows directly, so it relies on the grid showing rows in table order.
-        Ds.图书类别表.Rows(Me.BindingContext(Ds, "图书类别表").Position).Delete()
-        Dim b2 As New OleDb.OleDbCommandBuilder(Me.OleDbDataAdapter1)
-        b2.DataAdapter.Update(Me.Ds, "图书类别表")
+        ' The current row of the grid's view, whatever column the grid is sorted by.
+        Dim row As DataRow = Nothing
+        Try
+            row = CType(Me.BindingContext(Ds, "图书类别表").Current, DataRowView).Row
+            row.Delete()
+            Dim b2 As New OleDb.OleDbCommandBuilder(Me.OleDbDataAdapter1)
+            b2.DataAdapter.Update(Me.Ds, "图书类别表")
+        Catch ex As Exception
+            ' A refused delete leaves the row in place.
+            If row IsNot Nothing Then row.RejectChanges()
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click

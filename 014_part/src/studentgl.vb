@@ -68,20 +68,29 @@ Public Class studentgl
         If MessageBox.Show("确认要删除该学生的信息吗", "提醒", MessageBoxButtons.OKCancel, MessageBoxIcon.Warning) = DialogResult.Cancel Then
             Exit Sub
         End If
-        OleDbConnection1.Open()
-        Dim mysql As String
-        mysql = "delete * from 学生信息表 where 学号=?"
-        OleDbDataAdapter1.DeleteCommand.Connection = OleDbConnection1
-        ' Replaces the designer's delete text with a key-only match; only the first parameter,
-        ' Original_学号, gets a value here.
-        OleDbDataAdapter1.DeleteCommand.CommandText = mysql
-        OleDbDataAdapter1.DeleteCommand.Parameters(0).Value = txt1.Text
-        OleDbDataAdapter1.DeleteCommand.ExecuteNonQuery()
-        Ds.学生信息表.Clear()
-        DataGrid1.DataSource = Nothing
-        OleDbDataAdapter1.Fill(Ds, "学生信息表")
-        DataGrid1.SetDataBinding(Ds, "学生信息表")
-        OleDbConnection1.Close()
-        MessageBox.Show("该学生的信息已被删除!", "恭喜", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Try
+            OleDbConnection1.Open()
+            Dim mysql As String
+            mysql = "delete * from 学生信息表 where 学号=?"
+            OleDbDataAdapter1.DeleteCommand.Connection = OleDbConnection1
+            ' Replaces the designer's delete text with a key-only match; only the first parameter,
+            ' Original_学号, gets a value here.
+            OleDbDataAdapter1.DeleteCommand.CommandText = mysql
+            OleDbDataAdapter1.DeleteCommand.Parameters(0).Value = txt1.Text
+            If OleDbDataAdapter1.DeleteCommand.ExecuteNonQuery() = 0 Then
+                OleDbConnection1.Close()
+                MsgBox("没有学号为" & txt1.Text & "的学生！")
+                Exit Sub
+            End If
+            Ds.学生信息表.Clear()
+            DataGrid1.DataSource = Nothing
+            OleDbDataAdapter1.Fill(Ds, "学生信息表")
+            DataGrid1.SetDataBinding(Ds, "学生信息表")
+            OleDbConnection1.Close()
+            MessageBox.Show("该学生的信息已被删除!", "恭喜", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Catch ex As Exception
+            OleDbConnection1.Close()
+            MsgBox(ex.Message)
+        End Try
     End Sub
 End Class

@@ -52,6 +52,7 @@ Public Class LoginTests
         Assert.Empty(LogIn("admin", "admin"))
         Dim main = Opened(Of mainform)()
         Assert.NotNull(main)
+        Assert.False(identity.Visible)
         Assert.Null(Opened(Of UserSelect)())
         main.Button1.PerformClick()
         Assert.NotNull(Opened(Of studentgl)())
@@ -59,6 +60,9 @@ Public Class LoginTests
         Assert.NotNull(Opened(Of booklbgl)())
         main.Button3.PerformClick()
         Assert.NotNull(Opened(Of bookjieyue)())
+        ' Closing the main window closes the hidden login window, which ends the program.
+        main.Button4.PerformClick()
+        Assert.True(identity.IsDisposed)
     End Sub
 
     <Fact>
@@ -85,16 +89,16 @@ Public Class LoginTests
 
     <Fact>
     Public Sub ANewlyRegisteredIdLogsInAsAReaderAndAnExistingIdIsRefused()
-        Dim shown = Answering(Sub() identity.Button3.PerformClick(), Registering("newreader", "pw"), Press(DialogResult.OK))
+        Dim shown = Answering(Sub() identity.Button3.PerformClick(), Registering("admin", "pw"), Press(DialogResult.OK))
+        Assert.Contains("已存在", shown(1))
+        ' The existing account keeps its password.
+        Assert.Contains("密码错误!", LogIn("admin", "pw", Press(DialogResult.OK)).Single())
+
+        shown = Answering(Sub() identity.Button3.PerformClick(), Registering("newreader", "pw"), Press(DialogResult.OK))
         Assert.Contains("注册成功", shown(1))
         Assert.Empty(LogIn("newreader", "pw"))
         Assert.NotNull(Opened(Of UserSelect)())
         Assert.Null(Opened(Of mainform)())
-
-        shown = Answering(Sub() identity.Button3.PerformClick(), Registering("admin", "pw"), Press(DialogResult.OK))
-        Assert.Contains("已存在", shown(1))
-        ' The existing account keeps its password.
-        Assert.Contains("密码错误!", LogIn("admin", "pw", Press(DialogResult.OK)).Single())
     End Sub
 
     <Fact>

@@ -96,6 +96,21 @@ Public Class ManagementTests
     End Sub
 
     <Fact>
+    Public Sub AFailedStudentDeleteIsReportedAndLeavesTheConnectionClosed()
+        Dim file = IO.Path.Combine(db.Folder, "database.mdb")
+        Using f As New studentgl()
+            f.Show()
+            IO.File.Move(file, file & ".away")
+            Dim shown = Answering(Sub() f.Button3.PerformClick(), Press(DialogResult.OK), Press(DialogResult.OK))
+            Assert.Equal(2, shown.Count)
+            Assert.DoesNotContain("已被删除", shown(1))
+            Assert.Equal(ConnectionState.Closed, f.OleDbConnection1.State)
+            IO.File.Move(file & ".away", file)
+        End Using
+        Assert.Equal({"2024001", "2024002"}, Students())
+    End Sub
+
+    <Fact>
     Public Sub AnEditedStudentReachesTheDatabase()
         Using f As New studentgl()
             f.Show()
@@ -163,6 +178,29 @@ Public Class ManagementTests
         End Using
         Assert.Equal({"C01", "C03"}, Categories())
         Assert.Equal({"长篇小说", "诗歌"}, Stored(Of booklbgl)(Function(w) w.Ds.图书类别表, "名称"))
+    End Sub
+
+    <Fact>
+    Public Sub TheDeleteTakesTheRowShownOnASortedGridAndARefusedDeleteKeepsIt()
+        Using f As New booklbgl()
+            f.Show()
+            ' A click on the 编号 header sorts the grid's view, C02 first.
+            CType(CType(f.BindingContext(f.Ds, "图书类别表"), CurrencyManager).List, DataView).Sort = "编号 DESC"
+            f.BindingContext(f.Ds, "图书类别表").Position = 0
+            Assert.Equal("C02", f.booknumber.Text)
+            f.Button2.PerformClick()
+            Assert.Equal({"C01"}, Categories())
+
+            ' Another window renames C01 first, so this window's delete matches no row.
+            Using other As New booklbgl()
+                other.Show()
+                TypeInto(other.bookname, "长篇小说")
+                Answering(Sub() other.Button1.PerformClick(), Press(DialogResult.Yes), Press(DialogResult.OK))
+            End Using
+            Assert.Single(Answering(Sub() f.Button2.PerformClick(), Press(DialogResult.OK)))
+            Assert.Equal(DataRowState.Unchanged, f.Ds.图书类别表.FindBy编号("C01").RowState)
+        End Using
+        Assert.Equal({"C01"}, Categories())
     End Sub
 
     <Fact>
