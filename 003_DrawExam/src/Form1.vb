@@ -28,6 +28,8 @@ Public Class Form1
     Private Sub 新建ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新建ToolStripMenuItem.Click
         Dim g As Graphics = Me.CreateGraphics
         g.Clear(backColor)
+        g.Dispose()
+        If theImage IsNot Nothing Then ig.Dispose() : theImage.Dispose()
         theImage = New Bitmap(Me.ClientRectangle.Width, Me.ClientRectangle.Height)
         editFileName = "新建文件"
         Me.Text = "MyDraw" & vbTab & editFileName
@@ -71,16 +73,17 @@ Public Class Form1
                 Case drawTools.Line
                     ' Repaint the stored bitmap over the screen to wipe the previous preview; the
                     ' shape is drawn on screen only and reaches the bitmap on mouse up.
-                    Form1_Paint(Me, New PaintEventArgs(Me.CreateGraphics, Me.ClientRectangle))
+                    Form1_Paint(Me, New PaintEventArgs(g, Me.ClientRectangle))
                     g.DrawLine(New Pen(foreColor, 1), startPoint, New Point(e.X, e.Y))
                 Case drawTools.Ellipse
-                    Form1_Paint(Me, New PaintEventArgs(Me.CreateGraphics, Me.ClientRectangle))
+                    Form1_Paint(Me, New PaintEventArgs(g, Me.ClientRectangle))
                     ' Width and height are the drag offsets: dragging from (10, 20) to (110, 70)
                     ' gives a 100 by 50 box.
                     g.DrawEllipse(New Pen(foreColor, 1), startPoint.X, startPoint.Y, e.X - startPoint.X, e.Y - startPoint.Y)
                 Case drawTools.Rectangle
-                    Form1_Paint(Me, New PaintEventArgs(Me.CreateGraphics, Me.ClientRectangle))
-                    g.DrawRectangle(New Pen(foreColor, 1), startPoint.X, startPoint.Y, e.X - startPoint.X, e.Y - startPoint.Y)
+                    Form1_Paint(Me, New PaintEventArgs(g, Me.ClientRectangle))
+                    ' A box has no negative size, so its corner is the smaller of the two points.
+                    g.DrawRectangle(New Pen(foreColor, 1), Math.Min(startPoint.X, e.X), Math.Min(startPoint.Y, e.Y), Math.Abs(e.X - startPoint.X), Math.Abs(e.Y - startPoint.Y))
                 Case drawTools.String
                 Case drawTools.Rubber
                     g.DrawLine(New Pen(backColor, 20), oldPoint, New Point(e.X, e.Y))
@@ -91,6 +94,7 @@ Public Class Form1
                     oldPoint.Y = e.Y
             End Select
         End If
+        g.Dispose()
     End Sub
 
     Private Sub Form1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
@@ -117,7 +121,7 @@ Public Class Form1
             Case drawTools.Ellipse
                 ig.DrawEllipse(New Pen(foreColor, 1), startPoint.X, startPoint.Y, e.X - startPoint.X, e.Y - startPoint.Y)
             Case drawTools.Rectangle
-                ig.DrawRectangle(New Pen(foreColor, 1), startPoint.X, startPoint.Y, e.X - startPoint.X, e.Y - startPoint.Y)
+                ig.DrawRectangle(New Pen(foreColor, 1), Math.Min(startPoint.X, e.X), Math.Min(startPoint.Y, e.Y), Math.Abs(e.X - startPoint.X), Math.Abs(e.Y - startPoint.Y))
             Case drawTools.Rubber
         End Select
 
@@ -131,10 +135,11 @@ Public Class Form1
         Dim dc As Graphics = Me.CreateGraphics
         If Not theImage Is Nothing Then
             dc.Clear(Color.White)
-            ' The bitmap keeps the client size it had at New and is stretched to the current
-            ' client area.
-            dc.DrawImage(theImage, Me.ClientRectangle)
+            ' The bitmap keeps the client size it had at New and is drawn at that size, so strokes
+            ' stay under the pointer after a resize.
+            dc.DrawImage(theImage, 0, 0, theImage.Width, theImage.Height)
         End If
+        dc.Dispose()
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -86,6 +86,11 @@ Public Class DrawExamTests
         Drag(40, 40, 140, 100)
         Assert.Equal(1, Ink(New Rectangle(40, 40, 1, 1), Color.Black))
         Assert.Equal(1, Ink(New Rectangle(140, 100, 1, 1), Color.Black))
+        ' Dragged up and to the left, the same box.
+        f.新建ToolStripMenuItem.PerformClick()
+        Drag(140, 100, 40, 40)
+        Assert.Equal(1, Ink(New Rectangle(40, 40, 1, 1), Color.Black))
+        Assert.Equal(1, Ink(New Rectangle(140, 100, 1, 1), Color.Black))
         f.新建ToolStripMenuItem.PerformClick()
         f.ToolStripButton3.PerformClick()
         Drag(40, 40, 140, 100)
