@@ -8,6 +8,7 @@ Public Class Form1
     Private Declare Function ExtractIcon Lib "shell32.dll" Alias "ExtractIconA" (ByVal hInst As Int32, <MarshalAs(UnmanagedType.LPStr)> ByVal lpszExeFileName As String, ByVal nIconIndex As Int32) As IntPtr
     Private Declare Function GetDriveType Lib "kernel32" Alias "GetDriveTypeA" (<MarshalAs(UnmanagedType.LPStr)> ByVal nDrive As String) As Int32
     Private Declare Function SHGetFileInfo Lib "shell32.dll" (<MarshalAs(UnmanagedType.LPStr)> ByVal pszPath As String, ByVal dwFileAttributes As Int32, ByRef psfi As SHFILEINFO, ByVal cbFileInfo As Int32, ByVal uFlags As Int32) As IntPtr
+    Private Declare Function DestroyIcon Lib "user32" (ByVal hIcon As IntPtr) As Int32
     Private Const SHGFI_ICON = &H100
     Private Const SHGFI_SMALLICON = &H1
     Private Const SHGFI_LARGEICON = &H0
@@ -97,7 +98,8 @@ Public Class Form1
             Me.add_xunode(strDrive, DriveNode)
             ' Only the first drive holding any folder or file is listed at startup and recorded in
             ' pre.
-            If FirstAdd Then
+            ' A drive that is not ready (a removable drive with no medium) is not read.
+            If FirstAdd AndAlso Directory.Exists(strDrive) Then
                 Dim b As Boolean = Directory.GetDirectories(strDrive).Length > 0 Or Directory.GetFiles(strDrive).Length > 0
                 If b Then
                     FirstAdd = False
@@ -149,6 +151,8 @@ Public Class Form1
         myicon = myExtractIcon("%SystemRoot%\system32\shell32.dll", 3)
         Me.LisrimageList.Images.Add(myicon) '向imglist中添加图标
         Me.LisrimageList2.Images.Add(myicon)
+        ' The image lists keep copies; the shell's icon handle is released.
+        DestroyIcon(myicon.Handle)
 
         Me.ListView1.Clear()
         Me.ListView1.Columns.Add("文件名", 160, HorizontalAlignment.Left)
@@ -174,9 +178,8 @@ Public Class Form1
         Try
             filesLong = di2.GetFiles()
         Catch ex As Exception
-            ' An unreadable file list returns here, after the folders are listed but before
-            ' strFilePath, TextBox1 and the cursor are updated.
-            Return
+            ' An unreadable file list lists the folders alone.
+            filesLong = New FileInfo() {}
         End Try
         Dim listItems(3) As String
         Dim count2 As Integer = 0
@@ -251,6 +254,7 @@ Public Class Form1
 
 
                     imageList.Images.Add(myIcon) '向imglist中添加图标
+                    DestroyIcon(myFileInfo.hIcon)
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -264,6 +268,7 @@ Public Class Form1
                     myIcon = System.Drawing.Icon.FromHandle(myFileInfo.hIcon)
 
                     imageList.Images.Add(myIcon) '向imglist中添加图标
+                    DestroyIcon(myFileInfo.hIcon)
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -327,13 +332,16 @@ Public Class Form1
                 Me.InitList2(path)
             End If
         Catch ex As Exception
+            Cursor = Cursors.Arrow
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub TreeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
-        ' Mono raises this before MouseDown, so treenode is taken from the event. TopNode is ignored.
+        ' Mono raises this before MouseDown, so treenode is taken from the event. The root
+        ' 我的电脑 is ignored (TopNode is only the first visible node once the tree scrolls).
         treenode = e.Node
-        If treenode Is Nothing OrElse treenode.Equals(TreeView1.TopNode) Then
+        If treenode Is Nothing OrElse treenode.Equals(TreeView1.Nodes(0)) Then
         Else
             ' FullPath begins with the root text 我的电脑 and a separator, which is five characters. A
             ' drive node's text already ends in a separator, so "我的电脑\C:\\Windows" becomes
@@ -353,14 +361,15 @@ Public Class Form1
     Private Sub TreeView1_BeforeExpand(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles TreeView1.BeforeExpand
         Try
             treenode = e.Node
-            If treenode Is Nothing OrElse treenode.Equals(TreeView1.TopNode) Then
+            If treenode Is Nothing OrElse treenode.Equals(TreeView1.Nodes(0)) Then
 
             Else
                 ' Same path rule as AfterSelect: drop the five-character root prefix, then
-                ' collapse the doubled separator that follows the drive text.
-                Me.TextBox1.Text = treenode.FullPath.Substring(5)
-                TextBox1.Text = Replace(Replace(TextBox1.Text, "\\", "\"), "/\", "/")
-                add_node(TextBox1.Text, treenode)
+                ' collapse the doubled separator that follows the drive text. The address box
+                ' keeps the listed folder, which paste copies into.
+                Dim dir As String = treenode.FullPath.Substring(5)
+                dir = Replace(Replace(dir, "\\", "\"), "/\", "/")
+                add_node(dir, treenode)
             End If
         Catch ex As Exception
             MsgBox("设备没准备好！")
@@ -445,18 +454,29 @@ Public Class Form1
         Dim f2 As New Form2
         f2.Show()
 
-        For Each item In linshi
-            '如果还是文件夹
-            If System.IO.Directory.Exists(item.ToString) Then
-                ' The paste target is whatever TextBox1 holds, which InitList2 and tree selection
-                ' set.
-                CopyFiles(item.ToString, Me.TextBox1.Text)
-            End If
-            If System.IO.File.Exists(item.ToString) Then
-                System.IO.File.Copy(item.ToString, Me.TextBox1.Text + "\" + New System.IO.FileInfo(item.ToString).Name, True)
-            End If
+        Try
+            For Each item In linshi
+                ' Pasting into an item's own folder would copy it onto itself, which fails (and under
+                ' Mono empties the file first).
+                If Path.GetDirectoryName(item.ToString).Replace("\"c, Path.DirectorySeparatorChar) = Me.TextBox1.Text.Replace("\"c, Path.DirectorySeparatorChar) Then Throw New IOException("不能粘贴到原文件夹：" & item.ToString)
+                '如果还是文件夹
+                If System.IO.Directory.Exists(item.ToString) Then
+                    ' The paste target is whatever TextBox1 holds, which InitList2 and tree selection
+                    ' set.
+                    CopyFiles(item.ToString, Me.TextBox1.Text)
+                End If
+                If System.IO.File.Exists(item.ToString) Then
+                    System.IO.File.Copy(item.ToString, Me.TextBox1.Text + "\" + New System.IO.FileInfo(item.ToString).Name, True)
+                End If
 
-        Next
+            Next
+        Catch ex As Exception
+            ' Nothing is deleted after a failed copy, not even for a cut.
+            f2.Close()
+            MsgBox(ex.Message)
+            Return
+        End Try
+
         ' For a cut, sources are deleted only after every item has been copied. isjt is cleared
         ' first, so pasting again only copies.
         If isjt = True Then
@@ -469,7 +489,9 @@ Public Class Form1
                     Try
                         System.IO.Directory.Delete(item.ToString, True)
                     Catch ex As Exception
-                        ' A failed delete returns at once, leaving later sources and Form2 open.
+                        ' A failed delete stops at once and is reported; later sources stay.
+                        f2.Close()
+                        MsgBox(ex.Message)
                         Return
                     End Try
                 End If
@@ -478,6 +500,8 @@ Public Class Form1
                     Try
                         System.IO.File.Delete(item.ToString)
                     Catch ex As Exception
+                        f2.Close()
+                        MsgBox(ex.Message)
                         Return
                     End Try
                 End If
@@ -536,6 +560,8 @@ Public Class Form1
         Next
     End Sub
     Private Sub copy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles copy.Click
+        ' A copy ends an earlier cut, so the paste deletes nothing.
+        isjt = False
         copyed()
     End Sub
 
@@ -564,8 +590,9 @@ Public Class Form1
                         Try
                             System.IO.Directory.Delete(linshi(i).ToString, True)
                         Catch ex As Exception
-                            ' The first failure stops the loop; later paths stay on disk although
-                            ' their items are already gone from the view.
+                            ' The first failure stops the loop and is reported; later paths stay
+                            ' on disk although their items are already gone from the view.
+                            MsgBox(ex.Message)
                             Return
                         End Try
                     End If
@@ -574,16 +601,16 @@ Public Class Form1
                         Try
                             System.IO.File.Delete(linshi(i).ToString)
                         Catch ex As Exception
+                            MsgBox(ex.Message)
                             Return
                         End Try
                     End If
                 Next
 
+                ' The deleted paths are dropped; a No or an empty selection keeps a pending cut or copy.
+                linshi.Clear()
             End If
         End If
-
-        ' Clearing here drops any pending cut or copy as well.
-        linshi.Clear()
 
     End Sub
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

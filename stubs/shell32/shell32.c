@@ -1,8 +1,9 @@
 /*
  * Stand-in for the Windows DLLs that 004_part (资源管理器) declares: shell32.dll's ExtractIconA and
- * SHGetFileInfo, and kernel32's GetDriveTypeA. Built as libshell32.so and libkernel32.so beside
- * the exe, where Mono looks for them. An icon is a blank placeholder made through libgdiplus, the
- * library that Mono's System.Drawing reads an icon handle with.
+ * SHGetFileInfo, kernel32's GetDriveTypeA and user32's DestroyIcon. Built as libshell32.so,
+ * libkernel32.so and libuser32.so beside the exe, where Mono looks for them. An icon is a blank
+ * placeholder made through libgdiplus, the library that Mono's System.Drawing reads an icon handle
+ * with.
  */
 #include <dlfcn.h>
 #include <stdint.h>
@@ -58,6 +59,14 @@ intptr_t SHGetFileInfo(const char *path, int32_t attributes, SHFILEINFO *info, i
         info->iIcon = 0;
     }
     return 1;
+}
+
+/* Releases an icon that ExtractIconA or SHGetFileInfo made. */
+int32_t DestroyIcon(void *icon)
+{
+    void *gdiplus = dlopen("libgdiplus.so.0", RTLD_LAZY);
+    DisposeImage dispose = gdiplus ? (DisposeImage)dlsym(gdiplus, "GdipDisposeImage") : 0;
+    return icon != 0 && dispose != 0 && dispose(icon) == 0;
 }
 
 /* 3 (a fixed drive) for a root that is a folder here, 1 (no such root) otherwise. */

@@ -154,6 +154,58 @@ Public Class ExplorerTests
     End Sub
 
     <Fact>
+    Public Sub ACopyEndsACutAndAPasteIntoTheSourceFolderIsRefused()
+        OpenTestFolder()
+        SelectItems("folder")
+        f.cut.PerformClick()
+        f.ListView1.SelectedItems.Clear()
+        SelectItems("a.txt")
+        f.copy.PerformClick()
+        ' Into the folder that holds a.txt: refused, for a copy and for a cut alike.
+        Dim shown = Answering(Sub() f.push.PerformClick(), Press(DialogResult.OK))
+        Assert.DoesNotContain("复制完成!", shown.Single())
+        Assert.Empty(Application.OpenForms.OfType(Of Form2)())
+        f.cut.PerformClick()
+        Answering(Sub() f.push.PerformClick(), Press(DialogResult.OK))
+        Assert.Equal("hello", File.ReadAllText(Path.Combine(dir, "a.txt")))
+
+        f.copy.PerformClick()
+        Activate("target")
+        Answering(Sub() f.push.PerformClick(), Press(DialogResult.OK))
+        Assert.True(File.Exists(Path.Combine(dir, "target", "a.txt")))
+        Assert.True(File.Exists(Path.Combine(dir, "a.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub ExpandingATreeFolderKeepsThePasteTargetAndFillsTheFirstVisibleNode()
+        ' More folders than the tree shows at once, so that it scrolls; each has a folder below.
+        For i = 1 To 40
+            Directory.CreateDirectory(Path.Combine(dir, "folder", "sub" & i, "deeper"))
+        Next
+        OpenTestFolder()
+        SelectItems("a.txt")
+        f.copy.PerformClick()
+        Activate("target")
+        Dim node = f.TreeView1.Nodes(0).Nodes(0)
+        For Each part In dir.Split({"/"c}, StringSplitOptions.RemoveEmptyEntries)
+            node = Child(node, part)
+        Next
+        Dim folder = Child(node, "folder")
+        folder.Expand()
+        Assert.Equal(Path.Combine(dir, "target"), f.TextBox1.Text)
+        Answering(Sub() f.push.PerformClick(), Press(DialogResult.OK))
+        Assert.True(File.Exists(Path.Combine(dir, "target", "a.txt")))
+        Assert.False(File.Exists(Path.Combine(dir, "folder", "a.txt")))
+
+        ' Scrolled down, the first visible node is a folder whose + is opened next.
+        folder.LastNode.EnsureVisible()
+        Dim top = f.TreeView1.TopNode
+        Assert.Same(folder, top.Parent)
+        top.Expand()
+        Assert.Equal({"deeper"}, top.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
+    End Sub
+
+    <Fact>
     Public Sub DeleteRemovesAfterYesAndKeepsAfterNo()
         OpenTestFolder()
         SelectItems("a.txt", "folder")
