@@ -22,8 +22,9 @@ Public Class Form1
         ' list would break this.
         Datarowlocal = DataSet1.Tables(0).Rows.Item(ListBox1.SelectedIndex)
         TextBox1.Text = Datarowlocal.Item(0)
-        TextBox2.Text = Datarowlocal.Item(1)
-        TextBox3.Text = Datarowlocal.Item(2)
+        ' Name and native place may be empty (DBNull), which ToString turns into "".
+        TextBox2.Text = Datarowlocal.Item(1).ToString()
+        TextBox3.Text = Datarowlocal.Item(2).ToString()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -24,6 +24,21 @@ Public Class GuideDataSetAndDataAdapterTests
     End Sub
 
     <Fact>
+    Public Sub AStudentWithNoNameOrPlaceFillsEmptyBoxes()
+        Using f As New Form1()
+            f.Show()
+            f.DataSet1.Tables(0).Rows.Add("2024004", DBNull.Value, DBNull.Value)
+            f.OleDbDataAdapter1.Update(f.DataSet1)
+        End Using
+        Using again As New Form1()
+            again.Show()
+            Assert.Equal("2024004: ", Lines(again)(3))
+            again.ListBox1.SelectedIndex = 3
+            Assert.Equal({"2024004", "", ""}, {again.TextBox1.Text, again.TextBox2.Text, again.TextBox3.Text})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub UpdateWritesTheEditedRowBack()
         Using f As New Form1()
             f.Show()
