@@ -8,11 +8,15 @@ Public Class Form1
 
     Private Sub 粘贴ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 粘贴ToolStripMenuItem.Click
         Dim DestnationDir As String = ""
+        ' Nothing has been copied yet.
+        If SourceFileName Is Nothing Then Exit Sub
         If DirTree.Focused Then
             DestnationDir = DirTree.SelectedNode.Text
         ElseIf FileList.Focused Then
             ' The destination is the parent of the first listed entry's path, so "C:\Data\a.txt"
-            ' gives "C:\Data", the folder whose contents are listed.
+            ' gives "C:\Data", the folder whose contents are listed. An empty list, or the drives
+            ' (which have no parent), give no folder.
+            If FileList.Items.Count = 0 OrElse Directory.GetParent(FileList.Items(0).Text) Is Nothing Then Exit Sub
             DestnationDir = Directory.GetParent(FileList.Items(0).Text).FullName
         End If
         ' Keeps only the text after the last directory separator, so "C:\Data\a.txt" gives "a.txt";

@@ -96,6 +96,25 @@ Public Class ExplorerTests
     End Sub
 
     <Fact>
+    Public Sub PasteBeforeACopyOrIntoTheListOfDrivesOrAnEmptyListDoesNothing()
+        f.DirTree.SelectedNode = f.DirTree.Nodes(0)
+        f.DirTree.Focus()
+        Assert.Empty(Answering(Sub() f.粘贴ToolStripMenuItem.PerformClick()))
+
+        SelectFolder(dir)
+        f.FileList.Focus()
+        f.FileList.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text.EndsWith("a.txt")).Selected = True
+        Answering(Sub() f.复制ToolStripMenuItem.PerformClick(), Press(DialogResult.OK))
+        f.DirTree.SelectedNode = f.DirTree.Nodes(0)
+        f.FileList.Focus()
+        Assert.Empty(Answering(Sub() f.粘贴ToolStripMenuItem.PerformClick()))
+        SelectFolder(Path.Combine(dir, "sub"))
+        Assert.Empty(Listed())
+        f.FileList.Focus()
+        Assert.Empty(Answering(Sub() f.粘贴ToolStripMenuItem.PerformClick()))
+    End Sub
+
+    <Fact>
     Public Sub ExitCloses()
         f.退出ToolStripMenuItem.PerformClick()
         Assert.False(f.Visible)
