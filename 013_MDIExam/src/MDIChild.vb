@@ -26,6 +26,8 @@ Public Class MDIChild
         End While
         sr.Close()
         RichTextBox1.Text = buf
+        ' The text just read is not a change.
+        isChanged = False
         Me.Text = fileName
     End Sub
 
@@ -46,6 +48,7 @@ Public Class MDIChild
             Dim sw As New StreamWriter(fileName)
             sw.Write(RichTextBox1.Text)
             sw.Close()
+            isChanged = False
         End If
     End Sub
 
@@ -54,10 +57,11 @@ Public Class MDIChild
         Dim sw As New StreamWriter(fileName)
         sw.Write(RichTextBox1.Text)
         sw.Close()
-        ' The name and title change only after the write succeeds, so a failed write keeps the old
-        ' path.
+        ' The name and title change, and the change flag clears, only after the write succeeds, so a
+        ' failed write keeps the old path.
         Me.fileName = fileName
         Me.Text = fileName
+        isChanged = False
     End Sub
 
     Private Sub MDIChild_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
@@ -67,6 +71,8 @@ Public Class MDIChild
             If (result = Windows.Forms.DialogResult.Yes) Then
                 '保存当前文件
                 Save()
+                ' A cancelled save dialog leaves the edits unsaved, so the window stays open.
+                e.Cancel = isChanged
             ElseIf (result = Windows.Forms.DialogResult.No) Then
                 ' Leaving e.Cancel False lets the window close and discards the edits.
                 Return

@@ -64,6 +64,13 @@ Public Class MDIExamTests
 
     <Fact>
     Public Sub ClosingAChangedChildAsksWhetherToSave()
+        ' Yes on an untitled child, then a cancelled save dialog: nothing is written and it stays.
+        Dim untitled = Active()
+        Editor(untitled).Text = "draft"
+        Dim asked = Answering(Sub() f.关闭ToolStripMenuItem.PerformClick(), Press(DialogResult.Yes), Press(DialogResult.Cancel))
+        Assert.Equal(2, asked.Count)
+        Assert.Contains(untitled, f.MdiChildren)
+
         Dim file = Path.Combine(dir, "c.txt")
         IO.File.WriteAllText(file, "old")
         Answering(Sub() f.打开ToolStripMenuItem.PerformClick(), FileName(file))
