@@ -27,6 +27,7 @@ Public Class Form1
                      rectf, strf)
         Y += font.Height + 30
         font.Dispose()
+        strf.Dispose()
         '绘制带下划线的文本
         font = New Font("Courier New", 12, FontStyle.Underline)
         rectf = New RectangleF(0, Y, 600, font.Height)
@@ -37,6 +38,7 @@ Public Class Form1
         Y += font.Height + 30
         '绘制多行文本
         font.Dispose()
+        strf.Dispose()
         font = New Font("Times New Roman", 12)
         ' Three lines tall: text wraps at 600 pixels, and whatever needs more than three lines is
         ' clipped.
