@@ -28,10 +28,14 @@ Public Class Form1
         gpPath.AddEllipse(New Rectangle(50, 90, 110, 60))
         '直線を追加
         gpPath.AddLine(30, 240, 290, 20)
+        Dim pen As New Pen(Color.OrangeRed, 5), brush As New SolidBrush(Color.LightGreen)
         '描画
-        e.Graphics.DrawPath(New Pen(Color.OrangeRed, 5), gpPath)
+        e.Graphics.DrawPath(pen, gpPath)
         '塗りつぶし
-        e.Graphics.FillPath(New SolidBrush(Color.LightGreen), gpPath)
+        e.Graphics.FillPath(brush, gpPath)
+        pen.Dispose()
+        brush.Dispose()
+        gpPath.Dispose()
     End Sub
 
 
