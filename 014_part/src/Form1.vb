@@ -53,6 +53,8 @@ Public Class Form1
                     AddHandler frmUser.FormClosed, Sub() Me.Close()
                     frmUser.Show()
                 End If
+                ' The login window hides while the opened window is open, and closing that window
+                ' closes this one, which ends the program.
                 Me.Hide()
             Else
                 MsgBox("密码错误!", , "登录失败")
