@@ -7,8 +7,8 @@ Public Class Form1
     Private editFileName As String
     Private theImage As Image
     Private ig As Graphics
-    Private foreColor As Color = Color.Black
-    Private backColor As Color = Color.White
+    Private penColor As Color = Color.Black
+    Private canvasColor As Color = Color.White
 
     Private Enum drawTools
         Pen
@@ -27,14 +27,14 @@ Public Class Form1
 
     Private Sub 新建ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新建ToolStripMenuItem.Click
         Dim g As Graphics = Me.CreateGraphics
-        g.Clear(backColor)
+        g.Clear(canvasColor)
         g.Dispose()
         If theImage IsNot Nothing Then ig.Dispose() : theImage.Dispose()
         theImage = New Bitmap(Me.ClientRectangle.Width, Me.ClientRectangle.Height)
         editFileName = "新建文件"
         Me.Text = "MyDraw" & vbTab & editFileName
         ig = Graphics.FromImage(theImage)
-        ig.Clear(backColor)
+        ig.Clear(canvasColor)
         ToolStrip1.Enabled = True
     End Sub
 
@@ -54,7 +54,7 @@ Public Class Form1
     Private Sub 颜色ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 颜色ToolStripMenuItem.Click
         Dim dlgColor As New ColorDialog
         If dlgColor.ShowDialog() = DialogResult.OK Then
-            foreColor = dlgColor.Color
+            penColor = dlgColor.Color
         End If
     End Sub
 
@@ -64,32 +64,32 @@ Public Class Form1
             Select Case drawTool
                 Case drawTools.None
                 Case drawTools.Pen
-                    g.DrawLine(New Pen(foreColor, 1), oldPoint, New Point(e.X, e.Y))
+                    g.DrawLine(New Pen(penColor, 1), oldPoint, New Point(e.X, e.Y))
                     ' Each segment goes to both screen and bitmap so the saved file matches the
                     ' view. The end point then becomes the next segment's start.
-                    ig.DrawLine(New Pen(foreColor, 1), oldPoint, New Point(e.X, e.Y))
+                    ig.DrawLine(New Pen(penColor, 1), oldPoint, New Point(e.X, e.Y))
                     oldPoint.X = e.X
                     oldPoint.Y = e.Y
                 Case drawTools.Line
                     ' Repaint the stored bitmap over the screen to wipe the previous preview; the
                     ' shape is drawn on screen only and reaches the bitmap on mouse up.
                     Form1_Paint(Me, New PaintEventArgs(g, Me.ClientRectangle))
-                    g.DrawLine(New Pen(foreColor, 1), startPoint, New Point(e.X, e.Y))
+                    g.DrawLine(New Pen(penColor, 1), startPoint, New Point(e.X, e.Y))
                 Case drawTools.Ellipse
                     Form1_Paint(Me, New PaintEventArgs(g, Me.ClientRectangle))
                     ' Width and height are the drag offsets: dragging from (10, 20) to (110, 70)
                     ' gives a 100 by 50 box.
-                    g.DrawEllipse(New Pen(foreColor, 1), startPoint.X, startPoint.Y, e.X - startPoint.X, e.Y - startPoint.Y)
+                    g.DrawEllipse(New Pen(penColor, 1), startPoint.X, startPoint.Y, e.X - startPoint.X, e.Y - startPoint.Y)
                 Case drawTools.Rectangle
                     Form1_Paint(Me, New PaintEventArgs(g, Me.ClientRectangle))
                     ' A box has no negative size, so its corner is the smaller of the two points.
-                    g.DrawRectangle(New Pen(foreColor, 1), Math.Min(startPoint.X, e.X), Math.Min(startPoint.Y, e.Y), Math.Abs(e.X - startPoint.X), Math.Abs(e.Y - startPoint.Y))
+                    g.DrawRectangle(New Pen(penColor, 1), Math.Min(startPoint.X, e.X), Math.Min(startPoint.Y, e.Y), Math.Abs(e.X - startPoint.X), Math.Abs(e.Y - startPoint.Y))
                 Case drawTools.String
                 Case drawTools.Rubber
-                    g.DrawLine(New Pen(backColor, 20), oldPoint, New Point(e.X, e.Y))
+                    g.DrawLine(New Pen(canvasColor, 20), oldPoint, New Point(e.X, e.Y))
                     ' The rubber paints the background colour with a 20-pixel pen, on screen and
                     ' into the bitmap.
-                    ig.DrawLine(New Pen(backColor, 20), oldPoint, New Point(e.X, e.Y))
+                    ig.DrawLine(New Pen(canvasColor, 20), oldPoint, New Point(e.X, e.Y))
                     oldPoint.X = e.X
                     oldPoint.Y = e.Y
             End Select
@@ -104,8 +104,8 @@ Public Class Form1
         If drawTool = drawTools.String Then
             '文字在按下的位置输入，屏幕和位图各画一次
             Dim str As String = InputBox("请输入文字")
-            Me.CreateGraphics.DrawString(str, Me.Font, New SolidBrush(foreColor), e.X, e.Y)
-            ig.DrawString(str, Me.Font, New SolidBrush(foreColor), e.X, e.Y)
+            Me.CreateGraphics.DrawString(str, Me.Font, New SolidBrush(penColor), e.X, e.Y)
+            ig.DrawString(str, Me.Font, New SolidBrush(penColor), e.X, e.Y)
         End If
     End Sub
 
@@ -117,11 +117,11 @@ Public Class Form1
             Case drawTools.Line
                 ' Shapes enter the bitmap only here, from the anchor to the release point, so the
                 ' saved file holds the final shape and no previews.
-                ig.DrawLine(New Pen(foreColor, 1), startPoint, New Point(e.X, e.Y))
+                ig.DrawLine(New Pen(penColor, 1), startPoint, New Point(e.X, e.Y))
             Case drawTools.Ellipse
-                ig.DrawEllipse(New Pen(foreColor, 1), startPoint.X, startPoint.Y, e.X - startPoint.X, e.Y - startPoint.Y)
+                ig.DrawEllipse(New Pen(penColor, 1), startPoint.X, startPoint.Y, e.X - startPoint.X, e.Y - startPoint.Y)
             Case drawTools.Rectangle
-                ig.DrawRectangle(New Pen(foreColor, 1), Math.Min(startPoint.X, e.X), Math.Min(startPoint.Y, e.Y), Math.Abs(e.X - startPoint.X), Math.Abs(e.Y - startPoint.Y))
+                ig.DrawRectangle(New Pen(penColor, 1), Math.Min(startPoint.X, e.X), Math.Min(startPoint.Y, e.Y), Math.Abs(e.X - startPoint.X), Math.Abs(e.Y - startPoint.Y))
             Case drawTools.Rubber
         End Select
 
