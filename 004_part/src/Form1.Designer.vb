@@ -36,9 +36,9 @@ Partial Class Form1
         Me.详细列表ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.文件夹ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
-        Me.LisrimageList2 = New System.Windows.Forms.ImageList(Me.components)
+        Me.ListImageList2 = New System.Windows.Forms.ImageList(Me.components)
         Me.toolimglist = New System.Windows.Forms.ImageList(Me.components)
-        Me.LisrimageList = New System.Windows.Forms.ImageList(Me.components)
+        Me.ListImageList = New System.Windows.Forms.ImageList(Me.components)
         Me.TreeImageList = New System.Windows.Forms.ImageList(Me.components)
         Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel()
         Me.SplitContainer1 = New System.Windows.Forms.SplitContainer()
@@ -153,11 +153,11 @@ Partial Class Form1
         Me.TextBox1.Size = New System.Drawing.Size(599, 21)
         Me.TextBox1.TabIndex = 3
         '
-        'LisrimageList2
+        'ListImageList2
         '
-        Me.LisrimageList2.ColorDepth = System.Windows.Forms.ColorDepth.Depth8Bit
-        Me.LisrimageList2.ImageSize = New System.Drawing.Size(16, 16)
-        Me.LisrimageList2.TransparentColor = System.Drawing.Color.Transparent
+        Me.ListImageList2.ColorDepth = System.Windows.Forms.ColorDepth.Depth8Bit
+        Me.ListImageList2.ImageSize = New System.Drawing.Size(16, 16)
+        Me.ListImageList2.TransparentColor = System.Drawing.Color.Transparent
         '
         'toolimglist
         '
@@ -165,11 +165,11 @@ Partial Class Form1
         Me.toolimglist.ImageSize = New System.Drawing.Size(16, 16)
         Me.toolimglist.TransparentColor = System.Drawing.Color.Transparent
         '
-        'LisrimageList
+        'ListImageList
         '
-        Me.LisrimageList.ColorDepth = System.Windows.Forms.ColorDepth.Depth8Bit
-        Me.LisrimageList.ImageSize = New System.Drawing.Size(16, 16)
-        Me.LisrimageList.TransparentColor = System.Drawing.Color.Transparent
+        Me.ListImageList.ColorDepth = System.Windows.Forms.ColorDepth.Depth8Bit
+        Me.ListImageList.ImageSize = New System.Drawing.Size(16, 16)
+        Me.ListImageList.TransparentColor = System.Drawing.Color.Transparent
         '
         'TreeImageList
         '
@@ -265,9 +265,9 @@ Partial Class Form1
     Friend WithEvents 小图标ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 详细列表ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents LisrimageList2 As System.Windows.Forms.ImageList
+    Friend WithEvents ListImageList2 As System.Windows.Forms.ImageList
     Friend WithEvents toolimglist As System.Windows.Forms.ImageList
-    Friend WithEvents LisrimageList As System.Windows.Forms.ImageList
+    Friend WithEvents ListImageList As System.Windows.Forms.ImageList
     Friend WithEvents TreeImageList As System.Windows.Forms.ImageList
     Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer

@@ -38,13 +38,11 @@ Public Class Form1
 
     Private Function myExtractIcon(ByVal FileName As String, ByVal iIndex As Integer) As Icon
         Dim i As IntPtr
-        Dim ico As Icon
         Try
             i = ExtractIcon(Me.Handle.ToInt32(), FileName, iIndex)
             ' A zero handle means no icon was found, and the function then returns Nothing.
             If i <> IntPtr.Zero Then
-                ico = Icon.FromHandle(i)
-                Return ico
+                Return Icon.FromHandle(i)
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -136,9 +134,9 @@ Public Class Form1
 
         Cursor = Cursors.WaitCursor '设置鼠标等待标示
         ' Both lists are emptied so icon indices restart at 0 for each folder shown.
-        Me.LisrimageList2.Images.Clear()
-        Me.LisrimageList.Images.Clear()
-        Me.ListView1.SmallImageList = Me.LisrimageList
+        Me.ListImageList2.Images.Clear()
+        Me.ListImageList.Images.Clear()
+        Me.ListView1.SmallImageList = Me.ListImageList
         Dim di2 As System.IO.DirectoryInfo
         Dim strShortName As String '短文件名
         Dim filesLong As System.IO.FileInfo()
@@ -149,8 +147,8 @@ Public Class Form1
 
         '获取默认文件图标
         myicon = myExtractIcon("%SystemRoot%\system32\shell32.dll", 3)
-        Me.LisrimageList.Images.Add(myicon) '向imglist中添加图标
-        Me.LisrimageList2.Images.Add(myicon)
+        Me.ListImageList.Images.Add(myicon) '向imglist中添加图标
+        Me.ListImageList2.Images.Add(myicon)
         ' The image lists keep copies; the shell's icon handle is released.
         DestroyIcon(myicon.Handle)
 
@@ -213,8 +211,8 @@ Public Class Form1
 
             Dim name As String = fi.FullName
             Try
-                SetIcon(LisrimageList, name, False)
-                SetIcon(LisrimageList2, name, True)
+                SetIcon(ListImageList, name, False)
+                SetIcon(ListImageList2, name, True)
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -278,29 +276,14 @@ Public Class Form1
     End Sub
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '获取一个默认的树结点图片
-        Dim myicon As Icon
-        myicon = myExtractIcon("%SystemRoot%\system32\shell32.dll", 15)
-        Me.TreeImageList.Images.Add(myicon)
-        Dim myicon1 As Icon
-        myicon1 = myExtractIcon("%SystemRoot%\system32\shell32.dll", 5)
-        Me.TreeImageList.Images.Add(myicon1)
-        Dim myicon2 As Icon
-        myicon2 = myExtractIcon("%SystemRoot%\system32\shell32.dll", 7)
-        Me.TreeImageList.Images.Add(myicon2)
-        Dim myicon3 As Icon
-        myicon3 = myExtractIcon("%SystemRoot%\system32\shell32.dll", 11)
-        Me.TreeImageList.Images.Add(myicon3)
-        Dim myicon4 As Icon
-        myicon4 = myExtractIcon("%SystemRoot%\system32\shell32.dll", 3)
-        Me.TreeImageList.Images.Add(myicon4)
-        Dim myicon5 As Icon
-        myicon5 = myExtractIcon("%SystemRoot%\system32\shell32.dll", 4)
-        Me.TreeImageList.Images.Add(myicon5)
-        Dim myicon6 As Icon
-        myicon6 = myExtractIcon("%SystemRoot%\system32\shell32.dll", 101)
-        Me.TreeImageList.Images.Add(myicon6)
-        myicon1 = myExtractIcon("%SystemRoot%\system32\shell32.dll", 8)
-        Me.TreeImageList.Images.Add(myicon1)
+        Me.TreeImageList.Images.Add(myExtractIcon("%SystemRoot%\system32\shell32.dll", 15))
+        Me.TreeImageList.Images.Add(myExtractIcon("%SystemRoot%\system32\shell32.dll", 5))
+        Me.TreeImageList.Images.Add(myExtractIcon("%SystemRoot%\system32\shell32.dll", 7))
+        Me.TreeImageList.Images.Add(myExtractIcon("%SystemRoot%\system32\shell32.dll", 11))
+        Me.TreeImageList.Images.Add(myExtractIcon("%SystemRoot%\system32\shell32.dll", 3))
+        Me.TreeImageList.Images.Add(myExtractIcon("%SystemRoot%\system32\shell32.dll", 4))
+        Me.TreeImageList.Images.Add(myExtractIcon("%SystemRoot%\system32\shell32.dll", 101))
+        Me.TreeImageList.Images.Add(myExtractIcon("%SystemRoot%\system32\shell32.dll", 8))
 
 
         ''获取分区信息
@@ -416,8 +399,8 @@ Public Class Form1
         ' 1 selects large icons, 2 small icons, and any other value the details view.
         If n = 1 Then
             ' The large-icon list is set to 32×32 before it is assigned to the view.
-            LisrimageList2.ImageSize = New Size(32, 32)
-            Me.ListView1.LargeImageList = Me.LisrimageList2
+            ListImageList2.ImageSize = New Size(32, 32)
+            Me.ListView1.LargeImageList = Me.ListImageList2
             If Me.ListView1.View = View.Details Or Me.ListView1.View = View.SmallIcon Then
                 Me.ListView1.View = View.LargeIcon
             End If

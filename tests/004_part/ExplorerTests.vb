@@ -64,8 +64,8 @@ Public Class ExplorerTests
         Dim row = Item(file.Name)
         Assert.Equal(file.Length & " 字节", row.SubItems(1).Text)
         Assert.Equal(file.CreationTime.ToString(), row.SubItems(2).Text)
-        Assert.Equal(1 + New DirectoryInfo("/").GetFiles().Length, f.LisrimageList.Images.Count)
-        Assert.Equal(New Size(16, 16), f.LisrimageList.Images(1).Size)
+        Assert.Equal(1 + New DirectoryInfo("/").GetFiles().Length, f.ListImageList.Images.Count)
+        Assert.Equal(New Size(16, 16), f.ListImageList.Images(1).Size)
     End Sub
 
     <Fact>
@@ -223,7 +223,7 @@ Public Class ExplorerTests
     Public Sub TheViewMenuSwitchesViewsAndTheTreeHidesAndShows()
         f.大图标ToolStripMenuItem.PerformClick()
         Assert.Equal(View.LargeIcon, f.ListView1.View)
-        Assert.Same(f.LisrimageList2, f.ListView1.LargeImageList)
+        Assert.Same(f.ListImageList2, f.ListView1.LargeImageList)
         f.小图标ToolStripMenuItem.PerformClick()
         Assert.Equal(View.SmallIcon, f.ListView1.View)
         f.详细列表ToolStripMenuItem.PerformClick()
