@@ -7,26 +7,26 @@ Public Class Form1
     End Sub
 
     Private Sub 粘贴ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 粘贴ToolStripMenuItem.Click
-        Dim DestnationDir As String = ""
+        Dim DestinationDir As String = ""
         ' Nothing has been copied yet.
         If SourceFileName Is Nothing Then Exit Sub
         If DirTree.Focused Then
-            DestnationDir = DirTree.SelectedNode.Text
+            DestinationDir = DirTree.SelectedNode.Text
         ElseIf FileList.Focused Then
             ' The destination is the parent of the first listed entry's path, so "C:\Data\a.txt"
             ' gives "C:\Data", the folder whose contents are listed. An empty list, or the drives
             ' (which have no parent), give no folder.
             If FileList.Items.Count = 0 OrElse Directory.GetParent(FileList.Items(0).Text) Is Nothing Then Exit Sub
-            DestnationDir = Directory.GetParent(FileList.Items(0).Text).FullName
+            DestinationDir = Directory.GetParent(FileList.Items(0).Text).FullName
         End If
         ' Keeps only the text after the last directory separator, so "C:\Data\a.txt" gives "a.txt";
         ' with no separator, i is -1 and the whole string is kept.
         Dim i As Integer = SourceFileName.LastIndexOf(Path.DirectorySeparatorChar)
         Dim FileName As String = SourceFileName.Substring(i + 1)
         Try
-            MessageBox.Show("Copy to " & DestnationDir)
+            MessageBox.Show("Copy to " & DestinationDir)
             ' True lets the copy replace a file of the same name in the destination.
-            File.Copy(SourceFileName, Path.Combine(DestnationDir, FileName), True)
+            File.Copy(SourceFileName, Path.Combine(DestinationDir, FileName), True)
         Catch
             MessageBox.Show("本程序只能拷贝文件，拷贝文件夹需要编写递归过程，才能实现。")
         End Try
