@@ -43,13 +43,13 @@ Public Class Form1
 
     Private Sub 另存为ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 另存为ToolStripMenuItem.Click
         If (MdiChildren.Length > 0) Then
-            Dim openFileDlg As New SaveFileDialog()
-            openFileDlg.InitialDirectory = "c:\"
-            openFileDlg.Filter = "txt files (*.txt)|*.txt|All files (*.*)|*.*"
-            openFileDlg.FilterIndex = 0
-            If (openFileDlg.ShowDialog() = Windows.Forms.DialogResult.OK) Then
+            Dim saveFileDlg As New SaveFileDialog()
+            saveFileDlg.InitialDirectory = "c:\"
+            saveFileDlg.Filter = "txt files (*.txt)|*.txt|All files (*.*)|*.*"
+            saveFileDlg.FilterIndex = 0
+            If (saveFileDlg.ShowDialog() = Windows.Forms.DialogResult.OK) Then
                 Dim child As MDIChild = ActiveMdiChild
-                child.SaveAs(openFileDlg.FileName)
+                child.SaveAs(saveFileDlg.FileName)
             End If
         End If
     End Sub

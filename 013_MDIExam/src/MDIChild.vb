@@ -36,13 +36,13 @@ Public Class MDIChild
         '- 若当前编辑的是一个新的文件，弹出保存文件对话框，提示用户保存到指定的文件
         '- StreamWriter类用来写文件
         If (fileName = Untitled) Then
-            Dim openFileDlg As New SaveFileDialog()
-            openFileDlg.InitialDirectory = "c:\"
-            openFileDlg.Filter = "txt files (*.txt)|*.txt|All files (*.*)|*.*"
-            openFileDlg.FilterIndex = 0
-            If (openFileDlg.ShowDialog() = Windows.Forms.DialogResult.OK) Then
+            Dim saveFileDlg As New SaveFileDialog()
+            saveFileDlg.InitialDirectory = "c:\"
+            saveFileDlg.Filter = "txt files (*.txt)|*.txt|All files (*.*)|*.*"
+            saveFileDlg.FilterIndex = 0
+            If (saveFileDlg.ShowDialog() = Windows.Forms.DialogResult.OK) Then
                 ' If the dialog is cancelled nothing is written and the document stays untitled.
-                SaveAs(openFileDlg.FileName)
+                SaveAs(saveFileDlg.FileName)
             End If
         Else
             Dim sw As New StreamWriter(fileName)
