@@ -73,7 +73,7 @@ Public Class Form1
     End Sub
 
     Private Sub Text1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Text1.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyCode = Keys.Enter Then
             Text2.Focus()
         End If
     End Sub

@@ -40,15 +40,15 @@ Partial Public Class bookjieyue
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click  '增加记录
-        Dim miduanhao As String
+        Dim sql As String
         Try
             ' Only the loan number is checked; the other fields may be empty.
             If TextBox1.Text <> "" Then
                 OleDbConnection1.Open()
-                miduanhao = "insert into 借阅信息表(借阅编号, 图书名称, 图书编号, 学生姓名, 学生学号, 出借日期, 还书日期) " & _
+                sql = "insert into 借阅信息表(借阅编号, 图书名称, 图书编号, 学生姓名, 学生学号, 出借日期, 还书日期) " & _
                 " values(?, ?, ?, ?, ?, ?, ?)"
                 OleDbDataAdapter1.InsertCommand.Connection = OleDbConnection1
-                OleDbDataAdapter1.InsertCommand.CommandText = miduanhao
+                OleDbDataAdapter1.InsertCommand.CommandText = sql
                 ' OleDb binds parameters by position, not by name, so these seven must be added in
                 ' the same order as the question marks. Clearing first replaces the designer's
                 ' column-bound parameters.
@@ -83,14 +83,14 @@ Partial Public Class bookjieyue
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click  '删除一条记录
-        Dim Miduanhao As String
+        Dim sql As String
         Dim result = MessageBox.Show("确认要删除该学生的信息吗", "提醒", MessageBoxButtons.OKCancel, MessageBoxIcon.Warning)
         If result = Windows.Forms.DialogResult.Cancel Then Exit Sub
         Try
             OleDbConnection1.Open()
-            Miduanhao = "delete * from 借阅信息表 where 借阅编号=?"
+            sql = "delete * from 借阅信息表 where 借阅编号=?"
             OleDbDataAdapter1.DeleteCommand.Connection = OleDbConnection1
-            OleDbDataAdapter1.DeleteCommand.CommandText = Miduanhao
+            OleDbDataAdapter1.DeleteCommand.CommandText = sql
             OleDbDataAdapter1.DeleteCommand.Parameters.Clear()
             ' Deletes whatever loan number the box shows, even if edited; a number that matches no
             ' row is reported.

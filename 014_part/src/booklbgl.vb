@@ -17,7 +17,7 @@ Public Class booklbgl
 
 #End Region
 
-    Private Sub mainform3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub booklbgl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '这条语句将数据装入表“Ds.图书类别表”中。您可以根据需要移动或删除它。
         Me.DataGrid1.DataSource = Nothing
         Me.OleDbDataAdapter1.Fill(Ds, "图书类别表")
@@ -26,13 +26,13 @@ Public Class booklbgl
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Try
-            Dim con As String
+            Dim sql As String
             Dim warningsname As String, warningsnumber As String
             If bookname.Text <> "" And booknumber.Text <> "" Then
                 OleDbConnection1.Open()
-                con = "insert into 图书类别表(编号,名称)  values(?,?)"
+                sql = "insert into 图书类别表(编号,名称)  values(?,?)"
                 OleDbDataAdapter1.InsertCommand.Connection = OleDbConnection1
-                OleDbDataAdapter1.InsertCommand.CommandText = con
+                OleDbDataAdapter1.InsertCommand.CommandText = sql
                 OleDbDataAdapter1.InsertCommand.Parameters("编号").Value = booknumber.Text
                 OleDbDataAdapter1.InsertCommand.Parameters("名称").Value = bookname.Text
                 OleDbDataAdapter1.InsertCommand.ExecuteNonQuery()
@@ -89,8 +89,8 @@ Public Class booklbgl
         Try
             row = CType(Me.BindingContext(Ds, "图书类别表").Current, DataRowView).Row
             row.Delete()
-            Dim b2 As New OleDb.OleDbCommandBuilder(Me.OleDbDataAdapter1)
-            b2.DataAdapter.Update(Me.Ds, "图书类别表")
+            Dim builder As New OleDb.OleDbCommandBuilder(Me.OleDbDataAdapter1)
+            builder.DataAdapter.Update(Me.Ds, "图书类别表")
         Catch ex As Exception
             ' A refused delete leaves the row in place.
             If row IsNot Nothing Then row.RejectChanges()
@@ -104,13 +104,13 @@ Public Class booklbgl
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            Dim con As String
+            Dim sql As String
             Dim warningsname As String, warningsnumber As String
             If bookname.Text <> "" And booknumber.Text <> "" Then
                 OleDbConnection1.Open()
-                con = "insert into 图书类别表(编号,名称)  values(?,?)"
+                sql = "insert into 图书类别表(编号,名称)  values(?,?)"
                 OleDbDataAdapter1.InsertCommand.Connection = OleDbConnection1
-                OleDbDataAdapter1.InsertCommand.CommandText = con
+                OleDbDataAdapter1.InsertCommand.CommandText = sql
                 OleDbDataAdapter1.InsertCommand.Parameters("编号").Value = booknumber.Text
                 OleDbDataAdapter1.InsertCommand.Parameters("名称").Value = bookname.Text
                 OleDbDataAdapter1.InsertCommand.ExecuteNonQuery()

@@ -1,6 +1,6 @@
 Public Class studentgl
 
-    Private Sub mainform1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub studentgl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Fill opens and closes the connection itself when it is closed.
         Me.DataGrid1.DataSource = Nothing
         Me.OleDbDataAdapter1.Fill(Me.Ds, "学生信息表")
@@ -70,12 +70,12 @@ Public Class studentgl
         End If
         Try
             OleDbConnection1.Open()
-            Dim mysql As String
-            mysql = "delete * from 学生信息表 where 学号=?"
+            Dim sql As String
+            sql = "delete * from 学生信息表 where 学号=?"
             OleDbDataAdapter1.DeleteCommand.Connection = OleDbConnection1
             ' Replaces the designer's delete text with a key-only match; only the first parameter,
             ' Original_学号, gets a value here.
-            OleDbDataAdapter1.DeleteCommand.CommandText = mysql
+            OleDbDataAdapter1.DeleteCommand.CommandText = sql
             OleDbDataAdapter1.DeleteCommand.Parameters(0).Value = txt1.Text
             If OleDbDataAdapter1.DeleteCommand.ExecuteNonQuery() = 0 Then
                 OleDbConnection1.Close()
