@@ -12,17 +12,14 @@ Public Class Form1
         ' With nothing selected, a new root is added, so the first item can be created on an empty
         ' tree.
         If (TreeView1.SelectedNode Is Nothing) Then
-            Dim tmpNode As New TreeNode("根节点")
-            TreeView1.Nodes.Add(tmpNode)
+            TreeView1.Nodes.Add(New TreeNode("根节点"))
             Return
         End If
         ' A root has no Parent, so its sibling goes into the top-level collection.
         If (TreeView1.SelectedNode.Parent IsNot Nothing) Then
-            Dim tmpNode As New TreeNode("同级节点")
-            TreeView1.SelectedNode.Parent.Nodes.Add(tmpNode)
+            TreeView1.SelectedNode.Parent.Nodes.Add(New TreeNode("同级节点"))
         Else '如果是根节点
-            Dim tmpNode As New TreeNode("根节点")
-            TreeView1.Nodes.Add(tmpNode)
+            TreeView1.Nodes.Add(New TreeNode("根节点"))
         End If
     End Sub
 
@@ -30,8 +27,7 @@ Public Class Form1
         If (TreeView1.SelectedNode Is Nothing) Then
             MessageBox.Show("没有选中任何节点")
         Else
-            Dim tmpNode As New TreeNode("同级节点子节点")
-            TreeView1.SelectedNode.Nodes.Add(tmpNode)
+            TreeView1.SelectedNode.Nodes.Add(New TreeNode("同级节点子节点"))
             ' Expands the whole tree, not only the selected branch, so the new child is visible.
             TreeView1.ExpandAll() '展开所有节点
         End If
